@@ -1,0 +1,20 @@
+Imports System.IO
+Imports System.Net
+
+Public Class UpdateChangelog
+
+    Private Sub UpdateChangelog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Text = "Changelog Update (Version " & UpdateVer & ")"
+        Try
+            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
+            Dim request As HttpWebRequest = CType(WebRequest.Create("https://updates.example/update/changelog.txt"), HttpWebRequest)
+            Dim response = CType(request.GetResponse(), HttpWebResponse)
+            Dim info = New StreamReader(response.GetResponseStream())
+            rtfChangelog.Text = info.ReadToEnd()
+            info.Close()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+End Class
