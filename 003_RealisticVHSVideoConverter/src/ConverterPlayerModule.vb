@@ -1,5 +1,5 @@
 Imports System.IO
-Imports ProgramResources = Realistic_VHS_Video_Converter.My.Resources.Resources
+Imports ProgramResources = Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources
 
 ''' <summary>
 ''' Builds and runs the ffplay preview and the multi-pass ffmpeg conversion from the current form

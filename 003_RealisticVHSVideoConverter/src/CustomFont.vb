@@ -12,16 +12,16 @@ Module CustomFont
             ' Indexes 0 and 3 share the vcr font; any other index keeps whichever font data was
             ' set last.
             If Main.cmbFonts.SelectedIndex = 0 Or Main.cmbFonts.SelectedIndex = 3 Then
-                FontName = Global.Realistic_VHS_Video_Converter.My.Resources.Resources.vcr
-                FontLength = Global.Realistic_VHS_Video_Converter.My.Resources.Resources.vcr.Length
+                FontName = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.vcr
+                FontLength = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.vcr.Length
             End If
             If Main.cmbFonts.SelectedIndex = 1 Then
-                FontName = Global.Realistic_VHS_Video_Converter.My.Resources.Resources.teletactile
-                FontLength = Global.Realistic_VHS_Video_Converter.My.Resources.Resources.teletactile.Length
+                FontName = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.teletactile
+                FontLength = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.teletactile.Length
             End If
             If Main.cmbFonts.SelectedIndex = 2 Then
-                FontName = Global.Realistic_VHS_Video_Converter.My.Resources.Resources.kindlyrewind
-                FontLength = Global.Realistic_VHS_Video_Converter.My.Resources.Resources.kindlyrewind.Length
+                FontName = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.kindlyrewind
+                FontLength = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.kindlyrewind.Length
             End If
             ' Every call builds a new collection from the selected font bytes.
             LoadFont()

@@ -321,19 +321,19 @@ Public Class Main
             ' Index 1 to 7 maps to overlay1 to overlay7. Index 0 writes nothing, but the button is
             ' disabled at index 0. False means any earlier overlay.mp4 is overwritten.
             If Me.lstOverlayEffects.SelectedIndex = 1 Then
-                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", My.Resources.Resources.overlay1, False)
+                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.overlay1, False)
             ElseIf Me.lstOverlayEffects.SelectedIndex = 2 Then
-                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", My.Resources.Resources.overlay2, False)
+                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.overlay2, False)
             ElseIf Me.lstOverlayEffects.SelectedIndex = 3 Then
-                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", My.Resources.Resources.overlay3, False)
+                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.overlay3, False)
             ElseIf Me.lstOverlayEffects.SelectedIndex = 4 Then
-                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", My.Resources.Resources.overlay4, False)
+                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.overlay4, False)
             ElseIf Me.lstOverlayEffects.SelectedIndex = 5 Then
-                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", My.Resources.Resources.overlay5, False)
+                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.overlay5, False)
             ElseIf Me.lstOverlayEffects.SelectedIndex = 6 Then
-                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", My.Resources.Resources.overlay6, False)
+                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.overlay6, False)
             ElseIf Me.lstOverlayEffects.SelectedIndex = 7 Then
-                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", My.Resources.Resources.overlay7, False)
+                My.Computer.FileSystem.WriteAllBytes(TempPath + "overlay.mp4", Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.overlay7, False)
             End If
             Dim MyProcess As New ProcessStartInfo
             ' CreateNoWindow takes effect only when UseShellExecute is False.

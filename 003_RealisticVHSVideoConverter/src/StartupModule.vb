@@ -97,7 +97,7 @@ Module StartupModule
                     Glitch0rAssembly.Close()
                     My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\glitch0r.dll")
                 Else
-                    My.Computer.FileSystem.WriteAllBytes(Application.StartupPath & "\glitch0r.dll", My.Resources.Resources.glitch0r, False)
+                    My.Computer.FileSystem.WriteAllBytes(Application.StartupPath & "\glitch0r.dll", Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.glitch0r, False)
                     Glitch0rAssembly = New StreamReader(Application.StartupPath & "\glitch0r.dll")
                 End If
             Catch ex As Exception

@@ -7,7 +7,7 @@ Public Class UpdateChangelog
         Me.Text = "Changelog Update (Version " & UpdateVer & ")"
         Try
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
-            Dim request As HttpWebRequest = CType(WebRequest.Create("https://updates.example/update/changelog.txt"), HttpWebRequest)
+            Dim request As HttpWebRequest = CType(WebRequest.Create(My.Settings.UpdateURL & "changelog.txt"), HttpWebRequest)
             Dim response = CType(request.GetResponse(), HttpWebResponse)
             Dim info = New StreamReader(response.GetResponseStream())
             rtfChangelog.Text = info.ReadToEnd()

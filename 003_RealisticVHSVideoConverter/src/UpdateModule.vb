@@ -22,7 +22,7 @@ Module UpdateModule
             CurrentVer = ProductVer & VersionType
 
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
-            Dim request As HttpWebRequest = CType(WebRequest.Create("https://updates.example/update/update.ini"), HttpWebRequest)
+            Dim request As HttpWebRequest = CType(WebRequest.Create(My.Settings.UpdateURL & "update.ini"), HttpWebRequest)
             Dim response = CType(request.GetResponse(), HttpWebResponse)
             Dim version As New StreamReader(response.GetResponseStream)
 
@@ -55,7 +55,7 @@ Module UpdateModule
             CurrentVer = ProductVer & VersionType
 
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
-            Dim request As HttpWebRequest = CType(WebRequest.Create("https://updates.example/update/update.ini"), HttpWebRequest)
+            Dim request As HttpWebRequest = CType(WebRequest.Create(My.Settings.UpdateURL & "update.ini"), HttpWebRequest)
             Dim response = CType(request.GetResponse(), HttpWebResponse)
             Dim version As New StreamReader(response.GetResponseStream)
 
@@ -181,7 +181,7 @@ Module UpdateModule
 
         Dim objRequest As System.Net.WebRequest
 
-        objRequest = System.Net.WebRequest.Create("https://google.com")
+        objRequest = System.Net.WebRequest.Create(My.Settings.InternetCheckURL)
 
         Try
             Dim objResponse As System.Net.WebResponse

@@ -145,7 +145,7 @@ Public Class German
         Translations.Button_Cancel = "Abbrechen"
         Translations.Button_Close = "Schließen"
         Translations.Button_PlayVideo = "Video abspielen"
-        Translations.Label_EstimatedTime = "Sekunden geschätzt"
+        Translations.Label_EstimatedTime = " Sekunden geschätzt"
 
         'CONVERT PROCESS CONSOLE 
         Translations.Caption_ProcessConsole = "Verarbeitungsprotokollkonsole"

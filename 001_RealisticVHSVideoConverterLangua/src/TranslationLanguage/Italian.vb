@@ -125,7 +125,7 @@ Public Class Italian
         Translations.Button_Cancel = "Annulla"
         Translations.Button_Close = "Chiudi"
         Translations.Button_PlayVideo = "Riproduci video"
-        Translations.Label_EstimatedTime = "secondi stimati"
+        Translations.Label_EstimatedTime = " secondi stimati"
         Translations.Caption_ProcessConsole = "Console di log di elaborazione"
         Translations.Menu_SaveFullLog = "Salva registro completo"
         Translations.Caption_ErrorReport = "Rapporto errori"

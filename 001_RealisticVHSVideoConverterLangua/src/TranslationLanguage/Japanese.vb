@@ -74,6 +74,7 @@ Public Class Japanese
         Translations.Label_OverlayEffects = "「オーバーレイ効果」"
         Translations.CheckBox_BlueScreen = "ブルースクリーンスタートアップ"
         Translations.CheckBox_SPOverlay = "SP オーバーレイ"
+        Translations.CheckBox_Watermark = "ウォーターマーク"
         Translations.ListBoxItem_NoOverlay = "なし"
         Translations.ListBoxItem_Overlay = "オーバーレイ "
         Translations.ComboBoxItem_VHS_LightBlue = "ライトブルー"
