@@ -99,17 +99,31 @@ Public Module AppHost
     ''' </summary>
     Public Function Answer(Work As Action, ParamArray Replies() As Object) As List(Of String)
         Dim Known = OnUI(Function() Dialogs())
-        Dim Running = MainWindow.BeginInvoke(Work)
+        Dim Running = Begin(Work)
         Dim Shown As New List(Of String)
         For Each Choice In Replies
             Dim Dialog = WaitFor(Function() OnUI(Function() Dialogs().Except(Known).FirstOrDefault()), 60)
             Known.Add(Dialog)
             Shown.Add(OnUI(Function() Respond(Dialog, Choice)))
         Next
-        Assert.True(Running.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(5)), "the action did not end")
-        MainWindow.EndInvoke(Running)
+        Finish(Running)
         Return Shown
     End Function
+
+    ''' <summary>
+    ''' Starts Work on the UI thread without waiting for it.
+    ''' </summary>
+    Public Function Begin(Work As Action) As IAsyncResult
+        Return MainWindow.BeginInvoke(Work)
+    End Function
+
+    ''' <summary>
+    ''' Waits for Work that Begin started, and fails with its error or when it does not end.
+    ''' </summary>
+    Public Sub Finish(Running As IAsyncResult)
+        Assert.True(Running.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(5)), "the action did not end")
+        MainWindow.EndInvoke(Running)
+    End Sub
 
     Private Function Dialogs() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form).Where(Function(w) w.Modal AndAlso w.Visible).ToList()

@@ -52,10 +52,12 @@ Module SoundModule
         If ArtifactIndex < 0 Or ArtifactIndex > 7 Then Exit Sub
         My.Computer.FileSystem.CreateDirectory(TempPath)
         My.Computer.FileSystem.WriteAllBytes(TempPath & "artifact.mp3", ProgramResources.ResourceManager.GetObject("artifact" & ArtifactIndex + 1), False)
+        ' Like the preview clip, ffplay gets the bare name and inherits TempPath as its directory.
+        ChDir(TempPath)
         ArtifactPlayer.StartInfo.CreateNoWindow = True
         ArtifactPlayer.StartInfo.UseShellExecute = False
         ArtifactPlayer.StartInfo.FileName = Application.StartupPath & "\ffplay.exe"
-        ArtifactPlayer.StartInfo.Arguments = "-nodisp -loop 0 -loglevel quiet -af volume=" & Main.trkArtifactVolume.Value / 100 & " """ & TempPath & "artifact.mp3"""
+        ArtifactPlayer.StartInfo.Arguments = "-nodisp -loop 0 -loglevel quiet -af volume=" & Main.trkArtifactVolume.Value / 100 & " artifact.mp3"
         ArtifactPlayer.Start()
     End Sub
 
