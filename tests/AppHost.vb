@@ -92,17 +92,19 @@ Public Module AppHost
     End Sub
 
     ''' <summary>
-    ''' Starts Work on the UI thread and answers, in turn, each modal window it opens: a DialogResult
-    ''' clicks that button of a message box, a String is typed into a file dialog and accepted, and
-    ''' Nothing closes the window. Returns the message, or the title, of each window, and fails when
-    ''' Work opens fewer windows or raises an error.
+    ''' Starts Work on the UI thread and answers, in turn, each modal window it opens until it ends: a
+    ''' DialogResult clicks that button of a message box, a String is typed into a file dialog and
+    ''' accepted, and Dismiss closes the window. Returns the message, or the title, of each window
+    ''' answered, and fails when Work raises an error.
     ''' </summary>
     Public Function Answer(Work As Action, ParamArray Replies() As Object) As List(Of String)
         Dim Known = OnUI(Function() Dialogs())
+        Known.Insert(0, MainWindow)
         Dim Running = Begin(Work)
         Dim Shown As New List(Of String)
         For Each Choice In Replies
-            Dim Dialog = WaitFor(Function() OnUI(Function() Dialogs().Except(Known).FirstOrDefault()), 60)
+            Dim Dialog = WaitFor(Function() If(Running.IsCompleted, Known(0), OnUI(Function() Dialogs().Except(Known).FirstOrDefault())), 60)
+            If Running.IsCompleted Then Exit For
             Known.Add(Dialog)
             Shown.Add(OnUI(Function() Respond(Dialog, Choice)))
         Next
@@ -121,9 +123,11 @@ Public Module AppHost
     ''' Waits for Work that Begin started, and fails with its error or when it does not end.
     ''' </summary>
     Public Sub Finish(Running As IAsyncResult)
-        Assert.True(Running.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(5)), "the action did not end")
+        Assert.True(Running.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(2)), "the action did not end")
         MainWindow.EndInvoke(Running)
     End Sub
+
+    Public ReadOnly Dismiss As New Object()
 
     Private Function Dialogs() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form).Where(Function(w) w.Modal AndAlso w.Visible).ToList()

@@ -57,14 +57,18 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
-    Public Sub ConvertToAviWithoutEffectsRunsTwoPasses()
+    Public Sub ConvertToAviWithoutEffectsRunsTwoPassesAndEndsWithTheChosenSound()
         Dim Output = NewFolder() & "vhs.avi"
         Browse(MakeClip(), Output, 1)
+        ' The chosen completion sound is a custom one that was removed: the conversion still ends well.
         OnUI(Sub()
                  F.Main.chkNoiseOverlay.Checked = False
                  F.Main.chkVHSStartup.Checked = False
+                 F.Settings.cmbSounds.SelectedIndex = 2
+                 CustomSoundFile = Nothing
              End Sub)
         Convert()
+        OnUI(Sub() F.Settings.cmbSounds.SelectedIndex = 0)
         Assert.Equal("mpeg4,video,4:3" & vbLf & "mp3,audio" & vbLf, Streams(Output))
         Assert.Equal("2/2", OnUI(Function() F.ConvertProgress.lblProgress.Text))
         CloseProgress()

@@ -85,7 +85,7 @@ Public Class PresetTests
     Public Sub LoadingAFileThatIsNotAPresetSaysSoAndReportsIt()
         File.WriteAllText(Folder & "Presets/notes.ini", "[Realistic VHS Video Converter Preset Profile]")
         OnUI(Sub() RefreshPresets())
-        Dim Shown = OnSelected("notes", Function() F.PresetsManager.btnLoadPreset, DialogResult.OK, Nothing)
+        Dim Shown = OnSelected("notes", Function() F.PresetsManager.btnLoadPreset, DialogResult.OK, Dismiss)
         Assert.Equal({Translations.MSG_NotAPreset, Translations.Caption_ErrorReport}, Shown)
         Assert.Contains("NullReferenceException", OnUI(Function() F.Error_Report.rtfReportLog.Text))
         OnUI(Sub() F.Error_Report.rtfReportLog.Clear())
