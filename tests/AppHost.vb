@@ -1,7 +1,6 @@
 Imports System.IO
 Imports System.Reflection
 Imports System.Threading
-Imports Realistic_VHS_Video_Converter_Languages_Libraries
 
 ''' <summary>
 ''' Runs the program in this process the way its own start does, on one UI thread, and lets the
@@ -127,12 +126,20 @@ Public Module AppHost
         MainWindow.EndInvoke(Running)
     End Sub
 
+    ''' <summary>
+    ''' The reply that closes a window, such as the error report.
+    ''' </summary>
     Public ReadOnly Dismiss As New Object()
 
     Private Function Dialogs() As List(Of Form)
         Return Application.OpenForms.Cast(Of Form).Where(Function(w) w.Modal AndAlso w.Visible).ToList()
     End Function
 
+    ''' <summary>
+    ''' Answers a window as a user does. A message box is Mono's MessageBoxForm, whose text and
+    ''' buttons are its fields msgbox_text and buttons; a file dialog takes the name in its one
+    ''' editable combo box.
+    ''' </summary>
     Private Function Respond(Dialog As Form, Answer As Object) As String
         Dim Text = Dialog.Text
         If TypeOf Answer Is DialogResult Then
