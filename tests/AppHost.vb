@@ -35,15 +35,16 @@ Public Module AppHost
     End Property
 
     ''' <summary>
-    ''' Starts the program once, with the default settings and StartLanguage saved, and notes what
-    ''' Main showed when it opened.
+    ''' Starts the program once, as at a first start (no saved settings) with StartLanguage chosen,
+    ''' and notes what Main showed when it opened.
     ''' </summary>
     Public Sub Start()
         SyncLock Folder
             If MainWindow IsNot Nothing Then Exit Sub
-            Saved.Reset()
+            ' Mono keeps the runner's saved settings in <local data>/.NET Foundation/xunit.console.exe_<evidence>_<hash>/.
+            Dim Store = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), ".NET Foundation")
+            If Directory.Exists(Store) Then Array.ForEach(Directory.GetDirectories(Store, "xunit.console.exe_*"), Sub(Old) Directory.Delete(Old, True))
             Saved.Language = StartLanguage
-            Saved.Save()
             Dim UI As New Thread(Sub() Global.Realistic_VHS_Video_Converter.My.MyApplication.Main(New String() {}))
             UI.SetApartmentState(ApartmentState.STA)
             UI.IsBackground = True

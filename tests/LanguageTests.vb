@@ -79,4 +79,15 @@ Public Class LanguageTests
              End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Apply also saves the update settings that no form shows, unchanged.
+    ''' </summary>
+    <Fact>
+    Public Sub ApplyKeepsTheUpdateSettings()
+        Answer(Sub() Click(F.Settings.btnApplySettings), DialogResult.OK)
+        Saved.Reload()
+        Assert.Equal("https://updates.example/update/", Saved.UpdateURL)
+        Assert.Equal("https://google.com", Saved.InternetCheckURL)
+    End Sub
+
 End Class

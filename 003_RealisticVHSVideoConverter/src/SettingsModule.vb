@@ -42,6 +42,9 @@ Module SettingsModule
         My.Settings.OverlayMP4CodecPreset = Settings.cmbOverlayMP4CodecPreset.SelectedItem
         My.Settings.OutputMP4CodecPreset = Settings.cmbOutputMP4CodecPreset.SelectedItem
         My.Settings.AutoUpdate = About.chkAutoUpdate.Checked
+        ' No form shows these two; set, so that Mono saves their values and not empty ones.
+        My.Settings.UpdateURL = My.Settings.UpdateURL
+        My.Settings.InternetCheckURL = My.Settings.InternetCheckURL
         My.Settings.Save()
         If Apply Then
             ApplyLanguage()
