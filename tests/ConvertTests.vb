@@ -43,7 +43,15 @@ Public Class ConvertTests
         Browse(MakeClip(), Output, 2)
         Assert.Equal(Output & ".mp4", OnUI(Function() F.Main.txtOutputLocation.Text))
         OnUI(Sub() F.Main.lstOverlayEffects.SelectedIndex = 3)
-        Convert()
+        ' A user whose culture writes decimals with a comma, as German does (the culture flows to the
+        ' UI thread with the click).
+        Dim Before = Globalization.CultureInfo.CurrentCulture
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Convert()
+        Finally
+            Globalization.CultureInfo.CurrentCulture = Before
+        End Try
         Assert.Equal("h264,video,4:3" & vbLf & "aac,audio" & vbLf, Streams(Output & ".mp4"))
         Assert.Equal(Translations.Label_Status_Complete, OnUI(Function() F.ConvertProgress.lblProgressStatus.Text))
         Assert.Equal("4/4", OnUI(Function() F.ConvertProgress.lblProgress.Text))

@@ -77,6 +77,9 @@ Module AssembliesLoaderModule
 
         Else
 
+            ' Stopped first, so that no tick re-enters while the steps below pump messages.
+            timerLoadAssembly.Stop()
+
             'Count of referenced assemblies
             Dim t As Object = Reflection.Assembly.GetExecutingAssembly.GetReferencedAssemblies.Count
 

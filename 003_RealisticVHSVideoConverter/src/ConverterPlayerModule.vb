@@ -97,11 +97,11 @@ Module ConverterPlayerModule
             CurveB3 = Main.txtCurveBlue3.Text
             ' The slider divided by 10 is stored as text, e.g. 15 becomes 1.5. The blur and grain
             ' values work the same way.
-            Saturation = Main.trkSaturation.Value / 10
-            SmartBlurIntensity = Main.trkSmartBlurIntensity.Value / 10
+            Saturation = (Main.trkSaturation.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+            SmartBlurIntensity = (Main.trkSmartBlurIntensity.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
             SmartBlurFilter = Main.trkSmartBlurFilter.Value
-            GrainNoise = Main.trkGrain.Value / 10
-            GaussianBlur = Main.trkGBlur.Value / 10
+            GrainNoise = (Main.trkGrain.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+            GaussianBlur = (Main.trkGBlur.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
             ChromaShift_Red = Main.trkChromaRed.Value
             ChromaShift_Blue = Main.trkChromaBlue.Value
 
@@ -109,7 +109,7 @@ Module ConverterPlayerModule
                 ' Slider values are divided by 1000 into frei0r parameters, e.g. 250 becomes 0.25,
                 ' and the fourth parameter is fixed at 0.11. The trailing comma joins it to
                 ' chromashift, and the empty string leaves the chain valid.
-                Glitch0rFilter = "frei0r=filter_name=glitch0r:filter_params=" & Main.trkGlitchFrequency.Value / 1000 & "|" & Main.trkGlitchBlockHeight.Value / 1000 & "|" & Main.trkGlitchShiftIntensity.Value / 1000 & "|0.11, "
+                Glitch0rFilter = "frei0r=filter_name=glitch0r:filter_params=" & (Main.trkGlitchFrequency.Value / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "|" & (Main.trkGlitchBlockHeight.Value / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "|" & (Main.trkGlitchShiftIntensity.Value / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "|0.11, "
             Else
                 Glitch0rFilter = vbNullString
             End If
@@ -151,7 +151,7 @@ Module ConverterPlayerModule
             PreviewPlayer.StartInfo.FileName = Application.StartupPath & "\ffplay.exe"
             ' -autoexit closes the player at the end of the clip. scale takes the resolution text
             ' with x replaced, e.g. 640x480 becomes 640:480.
-            PreviewPlayer.StartInfo.Arguments = "-i """ & PreviewFile & """ -vf """ & Glitch0rFilter & "chromashift=cbh=" & ChromaShift_Blue & ", chromashift=crh=" & ChromaShift_Red & ", pad=in_w+" & Main.trkWidthOffset.Value & ":in_h+" & Main.trkHeightOffset.Value & ":" & Main.trkXOffset.Value & ":" & Main.trkYOffset.Value & ", " & Interlacing & " curves=m='" & CurveM1 & " " & CurveM2 & "':r='" & CurveR1 & " " & CurveR2 & " " & CurveR3 & "':g='" & CurveG1 & " " & CurveG2 & "  " & CurveG3 & "':b='" & CurveB1 & "  " & CurveB2 & " " & CurveB3 & "':, eq=saturation=" & Saturation & ", scale=" & Main.cmbScrResolution.Text.Replace("x", ":") & ", smartblur=lr=" & SmartBlurIntensity & ":ls=" & SmartBlurFilter & ", boxblur=lr=0.5, noise=alls=" & GrainNoise & ":allf=t+u, gblur=sigma=" & GaussianBlur & ":steps=1, freezedetect, unsharp=luma_msize_x=15:luma_msize_y=9:luma_amount=5.0:chroma_msize_x=7:chroma_msize_y=3:chroma_amount=-2, format=yuv422p, setdar=4/3"" -af ""highpass=f=" & Main.trkHighPass.Value & ", lowpass=f=" & Main.trkLowPass.Value & ", " & Mono & " volume=" & Main.trkVideoVolume.Value / 300 & """ -autoexit -volume 100 -x 800 -y 600 -window_title """ & Realistic_VHS_Video_Converter_Languages_Libraries.Translations.FFplay_Caption_Preview & " - Realistic VHS Video Converter"""
+            PreviewPlayer.StartInfo.Arguments = "-i """ & PreviewFile & """ -vf """ & Glitch0rFilter & "chromashift=cbh=" & ChromaShift_Blue & ", chromashift=crh=" & ChromaShift_Red & ", pad=in_w+" & Main.trkWidthOffset.Value & ":in_h+" & Main.trkHeightOffset.Value & ":" & Main.trkXOffset.Value & ":" & Main.trkYOffset.Value & ", " & Interlacing & " curves=m='" & CurveM1 & " " & CurveM2 & "':r='" & CurveR1 & " " & CurveR2 & " " & CurveR3 & "':g='" & CurveG1 & " " & CurveG2 & "  " & CurveG3 & "':b='" & CurveB1 & "  " & CurveB2 & " " & CurveB3 & "':, eq=saturation=" & Saturation & ", scale=" & Main.cmbScrResolution.Text.Replace("x", ":") & ", smartblur=lr=" & SmartBlurIntensity & ":ls=" & SmartBlurFilter & ", boxblur=lr=0.5, noise=alls=" & GrainNoise & ":allf=t+u, gblur=sigma=" & GaussianBlur & ":steps=1, freezedetect, unsharp=luma_msize_x=15:luma_msize_y=9:luma_amount=5.0:chroma_msize_x=7:chroma_msize_y=3:chroma_amount=-2, format=yuv422p, setdar=4/3"" -af ""highpass=f=" & Main.trkHighPass.Value & ", lowpass=f=" & Main.trkLowPass.Value & ", " & Mono & " volume=" & (Main.trkVideoVolume.Value / 300).ToString(Globalization.CultureInfo.InvariantCulture) & """ -autoexit -volume 100 -x 800 -y 600 -window_title """ & Realistic_VHS_Video_Converter_Languages_Libraries.Translations.FFplay_Caption_Preview & " - Realistic VHS Video Converter"""
             PreviewPlayer.Start()
             PlayArtifactSound(Main.lstArtifacts.SelectedIndex)
             ' Blocks the UI thread until the player exits. The artifact sound started above runs
@@ -212,16 +212,16 @@ Module ConverterPlayerModule
         CurveB1 = Main.txtCurveBlue1.Text
         CurveB2 = Main.txtCurveBlue2.Text
         CurveB3 = Main.txtCurveBlue3.Text
-        Saturation = Main.trkSaturation.Value / 10
-        SmartBlurIntensity = Main.trkSmartBlurIntensity.Value / 10
+        Saturation = (Main.trkSaturation.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        SmartBlurIntensity = (Main.trkSmartBlurIntensity.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
         SmartBlurFilter = Main.trkSmartBlurFilter.Value
-        GrainNoise = Main.trkGrain.Value / 10
-        GaussianBlur = Main.trkGBlur.Value / 10
+        GrainNoise = (Main.trkGrain.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
+        GaussianBlur = (Main.trkGBlur.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture)
         ChromaShift_Red = Main.trkChromaRed.Value
         ChromaShift_Blue = Main.trkChromaBlue.Value
 
         If My.Computer.Info.OSFullName.Contains("Windows 10") = False Then
-            Glitch0rFilter = "frei0r=filter_name=glitch0r: filter_params =" & Main.trkGlitchFrequency.Value / 1000 & "|" & Main.trkGlitchBlockHeight.Value / 1000 & "|" & Main.trkGlitchShiftIntensity.Value / 1000 & "|0.11, "
+            Glitch0rFilter = "frei0r=filter_name=glitch0r: filter_params =" & (Main.trkGlitchFrequency.Value / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "|" & (Main.trkGlitchBlockHeight.Value / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "|" & (Main.trkGlitchShiftIntensity.Value / 1000).ToString(Globalization.CultureInfo.InvariantCulture) & "|0.11, "
         Else
             Glitch0rFilter = vbNullString
         End If
@@ -291,7 +291,7 @@ Module ConverterPlayerModule
                 ' fontsize is the slider plus 50, and y is measured from the 1080-pixel height set
                 ' by HDScale. Example: slider 20 gives fontsize 70 at y=1080-20-45, i.e. 1015. The
                 ' outline width is the slider divided by 10.
-                VHSSPTextOverlay = ", drawtext=fontfile=overlay.ttf:fontcolor=white:fontsize=" & Main.trkPlayStopOverlaySize.Value + 50 & ":x=30:y=1080-" & Main.trkPlayStopOverlaySize.Value & "-45:text='" & Main.cmbSPOverlay.SelectedItem & "':enable='between(t,0.4,8)':borderw=" & Main.trkPlayStopOverlayOutlineSize.Value / 10 & ":bordercolor=black"
+                VHSSPTextOverlay = ", drawtext=fontfile=overlay.ttf:fontcolor=white:fontsize=" & Main.trkPlayStopOverlaySize.Value + 50 & ":x=30:y=1080-" & Main.trkPlayStopOverlaySize.Value & "-45:text='" & Main.cmbSPOverlay.SelectedItem & "':enable='between(t,0.4,8)':borderw=" & (Main.trkPlayStopOverlayOutlineSize.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture) & ":bordercolor=black"
             Else
                 VHSSPTextOverlay = vbNullString
             End If
@@ -299,8 +299,8 @@ Module ConverterPlayerModule
             ' STOP shows from 0.4 to 2.5 s and PLAY from 2.51 to 8 s at the same spot, so the two
             ' captions never overlap.
             VHSStartupTextOverlay = _
-            "drawtext=fontfile=" & StopOverlayFont & ":fontcolor=white:fontsize=" & Main.trkPlayStopOverlaySize.Value + 50 & ":x=30:y=30:text='" & StopOverlayText & "':enable='between(t,0.4,2.5)':borderw=" & Main.trkPlayStopOverlayOutlineSize.Value / 10 & ":bordercolor=black, " & _
-            "drawtext=fontfile=" & PlayOverlayFont & ":fontcolor=white:fontsize=" & Main.trkPlayStopOverlaySize.Value + 50 & ":x=30:y=30:text='" & PlayOverlayText & " " & PlayOverlayIcon & "':enable='between(t,2.51,8)':borderw=" & Main.trkPlayStopOverlayOutlineSize.Value / 10 & ":bordercolor=black" & VHSSPTextOverlay
+            "drawtext=fontfile=" & StopOverlayFont & ":fontcolor=white:fontsize=" & Main.trkPlayStopOverlaySize.Value + 50 & ":x=30:y=30:text='" & StopOverlayText & "':enable='between(t,0.4,2.5)':borderw=" & (Main.trkPlayStopOverlayOutlineSize.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture) & ":bordercolor=black, " & _
+            "drawtext=fontfile=" & PlayOverlayFont & ":fontcolor=white:fontsize=" & Main.trkPlayStopOverlaySize.Value + 50 & ":x=30:y=30:text='" & PlayOverlayText & " " & PlayOverlayIcon & "':enable='between(t,2.51,8)':borderw=" & (Main.trkPlayStopOverlayOutlineSize.Value / 10).ToString(Globalization.CultureInfo.InvariantCulture) & ":bordercolor=black" & VHSSPTextOverlay
 
             VHSStartupVideoAudioDelay = 5
             endVideoFilter = """"
@@ -350,9 +350,9 @@ Module ConverterPlayerModule
                 ' The black tail covers the outro plus the intro, plus the 5-second startup when
                 ' enabled, less 0.01 s. Example: outro 3, intro 2, startup on gives
                 ' stop_duration=9.99.
-                OutroOverlay = " tpad=stop=-1:stop_duration=" & Main.trkOutroDuration.Value + Main.trkIntroDuration.Value + 5 - 0.01 & ":stop_mode=add:color=black,"
+                OutroOverlay = " tpad=stop=-1:stop_duration=" & (Main.trkOutroDuration.Value + Main.trkIntroDuration.Value + 5 - 0.01).ToString(Globalization.CultureInfo.InvariantCulture) & ":stop_mode=add:color=black,"
             Else
-                OutroOverlay = " tpad=stop=-1:stop_duration=" & Main.trkOutroDuration.Value + Main.trkIntroDuration.Value - 0.01 & ":stop_mode=add:color=black,"
+                OutroOverlay = " tpad=stop=-1:stop_duration=" & (Main.trkOutroDuration.Value + Main.trkIntroDuration.Value - 0.01).ToString(Globalization.CultureInfo.InvariantCulture) & ":stop_mode=add:color=black,"
             End If
         End If
 
@@ -386,7 +386,8 @@ Module ConverterPlayerModule
         ' tpad adds the intro as black frames at the start. adelay shifts the audio by the intro
         ' plus the startup seconds, turned into milliseconds by appending "000". Example: intro 2
         ' with the blue screen on gives adelay=7000|7000.
-        FullFFmpegCommand = "-i """ & InputVideo & """ -aspect 4:3 -vf ""fps=" & Main.trkFPS.Value & "+" & Main.trkFPS.Value & ", " & Glitch0rFilter & "chromashift=cbh=" & ChromaShift_Blue & ", chromashift=crh=" & ChromaShift_Red & ", pad=in_w+" & Main.trkWidthOffset.Value & ":in_h+" & Main.trkHeightOffset.Value & ":" & Main.trkXOffset.Value & ":" & Main.trkYOffset.Value & ", tpad=start_duration=" & Main.trkIntroDuration.Value & ":start_mode=add:color=black, " & OutroOverlay & " " & Interlacing & _
+        ' tinterlace=4 halves the frame rate, so with interlacing on the rate is doubled before it.
+        FullFFmpegCommand = "-i """ & InputVideo & """ -aspect 4:3 -vf ""fps=" & Main.trkFPS.Value & If(Main.chkInterlacing.Checked, "+" & Main.trkFPS.Value, "") & ", " & Glitch0rFilter & "chromashift=cbh=" & ChromaShift_Blue & ", chromashift=crh=" & ChromaShift_Red & ", pad=in_w+" & Main.trkWidthOffset.Value & ":in_h+" & Main.trkHeightOffset.Value & ":" & Main.trkXOffset.Value & ":" & Main.trkYOffset.Value & ", tpad=start_duration=" & Main.trkIntroDuration.Value & ":start_mode=add:color=black, " & OutroOverlay & " " & Interlacing & _
         " curves=m='" & CurveM1 & " " & CurveM2 & "':r='" & CurveR1 & " " & CurveR2 & " " & CurveR3 & "':g='" & CurveG1 & " " & CurveG2 & "  " & CurveG3 & "':b='" & CurveB1 & "  " & CurveB2 & " " & CurveB3 & "':, eq=saturation=" & Saturation & ", scale=" & Main.cmbScrResolution.Text.Replace("x", ":") & ", smartblur=lr=" & SmartBlurIntensity & ":ls=" & SmartBlurFilter & ",boxblur=0.4 , noise=alls=" & GrainNoise & ":allf=t+u, gblur=sigma=" & GaussianBlur & ":steps=1, unsharp=luma_msize_x=15:luma_msize_y=9:luma_amount=5.0:chroma_msize_x=7:chroma_msize_y=3:chroma_amount=-2, format=yuv422p"" -af ""highpass=f=" & Main.trkHighPass.Value & ", lowpass=f=" & Main.trkLowPass.Value & ", " & Mono & " adelay=" & Main.trkIntroDuration.Value + VHSStartupVideoAudioDelay & "000|" & Main.trkIntroDuration.Value + VHSStartupVideoAudioDelay & "000"" -vcodec h264 -preset " & InputMP4CodecPreset & " -crf " & Main.trkCRF.Value & " input_" & PassProgress & ".mp4"
 
         ConvertVideoProcess.StartInfo.CreateNoWindow = True
@@ -626,16 +627,16 @@ SkipToWatermarkFonts:
 
         ' The extension comes from OutputVideoFileDialog.FileName, not from OutputVideo. AVI uses
         ' MPEG-4 at -q:v 1, and MP4 uses H.264.
-        If OutputVideoFileDialog.FileName.EndsWith(".avi") Then
+        If OutputVideoFileDialog.FileName.EndsWith(".avi", StringComparison.OrdinalIgnoreCase) Then
             TempVideoOutputFile = "final.avi"
             VideoOutputCodec = " -q:v 1 -vcodec mpeg4 -preset " & OutputMP4CodecPreset & " "
-        ElseIf OutputVideoFileDialog.FileName.EndsWith(".mp4") Then
+        ElseIf OutputVideoFileDialog.FileName.EndsWith(".mp4", StringComparison.OrdinalIgnoreCase) Then
             TempVideoOutputFile = "final.mp4"
             VideoOutputCodec = " -vcodec h264 -preset " & OutputMP4CodecPreset & " "
         End If
 
         'Compiling Converted Video
-        FullFFmpegCommand = "-noautorotate  -i input_" & PassProgress - 1 & ".mp4 -stream_loop -1 -i artifact.mp3 -filter_complex ""[0:a]volume=" & Main.trkArtifactVolume.Value / 100 & " [music];volume=" & Main.trkVideoVolume.Value / 100 & "[1:a];[music][1:a] amix=inputs=2:duration=longest [audio_out];" & VHSStartupAudioDelay & """" & startVideoFilter & HDScale & VHSStartup & VHSStartupTextOverlay & Watermark & endVideoFilter & " -map 0:v -map ""[audio_out]""" & VideoOutputCodec & " -shortest " & TempVideoOutputFile
+        FullFFmpegCommand = "-noautorotate  -i input_" & PassProgress - 1 & ".mp4 -stream_loop -1 -i artifact.mp3 -filter_complex ""[0:a]volume=" & (Main.trkArtifactVolume.Value / 100).ToString(Globalization.CultureInfo.InvariantCulture) & " [music];volume=" & (Main.trkVideoVolume.Value / 100).ToString(Globalization.CultureInfo.InvariantCulture) & "[1:a];[music][1:a] amix=inputs=2:duration=longest [audio_out];" & VHSStartupAudioDelay & """" & startVideoFilter & HDScale & VHSStartup & VHSStartupTextOverlay & Watermark & endVideoFilter & " -map 0:v -map ""[audio_out]""" & VideoOutputCodec & " -shortest " & TempVideoOutputFile
         ' In the command above, -shortest ends the output with the shorter mapped stream, which
         ' bounds the endlessly looped artifact.mp3. Volume sliders are divided by 100, e.g. 50
         ' becomes 0.5.
@@ -772,17 +773,19 @@ SkipToWatermarkFonts:
 
     Public Sub CleanTempFiles()
         ' TempPath is left first because Windows will not delete a directory that is the current
-        ' directory. The loop retries with no delay and returns only once the directory is gone,
-        ' so a file still held open keeps it spinning.
+        ' directory. The loop retries every 100 ms; a file still held open after 5 s leaves the
+        ' directory to the next clean-up.
         ChDir(Application.StartupPath)
         If My.Computer.FileSystem.DirectoryExists(ConverterPlayerModule.TempPath) Then
+            Dim Tries As Integer = 0
             Do
                 Try
                     My.Computer.FileSystem.DeleteDirectory(ConverterPlayerModule.TempPath, FileIO.DeleteDirectoryOption.DeleteAllContents)
                 Catch ex As Exception
-
+                    Threading.Thread.Sleep(100)
+                    Tries += 1
                 End Try
-            Loop Until My.Computer.FileSystem.DirectoryExists(ConverterPlayerModule.TempPath) = False
+            Loop Until My.Computer.FileSystem.DirectoryExists(ConverterPlayerModule.TempPath) = False Or Tries = 50
         End If
     End Sub
 

@@ -31,19 +31,21 @@ Module CustomFont
     End Property
 
     Public Sub ResetFont()
+        ' The font data stays allocated while its collection draws, and is freed once it is dropped.
+        Marshal.FreeCoTaskMem(fontMemPointer)
         fontMemPointer = New IntPtr
         _pfc = Nothing
     End Sub
 
     Private Sub LoadFont()
         Try
+            ResetFont()
             _pfc = New PrivateFontCollection
             fontMemPointer = Marshal.AllocCoTaskMem(FontLength)
             ' FontLength is set together with FontName above, so the copy covers the whole
             ' resource.
             Marshal.Copy(FontName, 0, fontMemPointer, FontLength)
             _pfc.AddMemoryFont(fontMemPointer, FontLength)
-            Marshal.FreeCoTaskMem(fontMemPointer)
         Catch ex As Exception
         End Try
     End Sub

@@ -264,9 +264,8 @@ Public Class Main
         OutputVideoFileDialog.OverwritePrompt = False
         Dim MyResult As DialogResult = OutputVideoFileDialog.ShowDialog
         If MyResult = Windows.Forms.DialogResult.OK Then
-            ' EndsWith is case-sensitive, so a name ending in ".AVI" still gets an extension
-            ' appended.
-            If Not OutputVideoFileDialog.FileName.EndsWith(".avi") And Not OutputVideoFileDialog.FileName.EndsWith(".mp4") Then
+            ' A name already ending in .avi or .mp4, in any case, gets no extension appended.
+            If Not OutputVideoFileDialog.FileName.EndsWith(".avi", StringComparison.OrdinalIgnoreCase) And Not OutputVideoFileDialog.FileName.EndsWith(".mp4", StringComparison.OrdinalIgnoreCase) Then
                 ' FilterIndex is 1-based and follows the filter order above: 1 is AVI, 2 is MP4.
                 If OutputVideoFileDialog.FilterIndex = 1 Then
                     ' Inserting at Length appends the extension.

@@ -10,13 +10,13 @@ Public Class PreviewBlueScreenOverlay
 
     Public Sub picBlueScreenPreview_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles picBlueScreenPreview.Paint
         If (Main.cmbBlueScreenVariations.SelectedIndex = 2) Then
-            picBlueScreenPreview.CreateGraphics.Clear(Color.FromArgb(3, 0, 179))
+            e.Graphics.Clear(Color.FromArgb(3, 0, 179))
             picBlueScreenPreview.BackColor = Color.FromArgb(3, 0, 179)
         ElseIf (Main.cmbBlueScreenVariations.SelectedIndex = 1) Then
-            picBlueScreenPreview.CreateGraphics.Clear(Color.Blue)
+            e.Graphics.Clear(Color.Blue)
             picBlueScreenPreview.BackColor = Color.Blue
         Else
-            picBlueScreenPreview.CreateGraphics.Clear(Color.FromArgb(44, 25, 252))
+            e.Graphics.Clear(Color.FromArgb(44, 25, 252))
             picBlueScreenPreview.BackColor = Color.FromArgb(44, 25, 252)
         End If
         ' Font indexes outside 0 to 3 keep the play text from the previous paint.

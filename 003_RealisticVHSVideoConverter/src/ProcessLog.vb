@@ -12,9 +12,9 @@ Public Class ProcessLog
             If SaveLogDialog.ShowDialog() = DialogResult.OK Then
                 ' The writer is closed before Process.Start, so the file is fully written when its
                 ' default program opens it.
-                Dim outstream As StreamWriter = New StreamWriter(SaveLogDialog.FileName)
-                outstream.Write(rtfLog.Text)
-                outstream.Close()
+                Using outstream As StreamWriter = New StreamWriter(SaveLogDialog.FileName)
+                    outstream.Write(rtfLog.Text)
+                End Using
                 Process.Start(SaveLogDialog.FileName)
             End If
         Catch ex As Exception

@@ -67,13 +67,14 @@ Public Class Settings
         ' Custom list entries are file names without extension. For example, "bell" maps to
         ' StartupPath\Sounds\bell.wav.
         If Not My.Computer.FileSystem.FileExists(Application.StartupPath & "\Sounds\" & cmbCustomSounds.SelectedItem & ".wav") Then Exit Sub
-        ' A failed delete is silently ignored and the list is not reloaded.
+        ' A failed delete goes to the error report, and the list is not reloaded.
         Try
             StopSound()
             CustomSoundFile = Nothing
             My.Computer.FileSystem.DeleteFile(Application.StartupPath & "\Sounds\" & cmbCustomSounds.SelectedItem & ".wav")
             LoadCustomSounds(CustomSoundIndex)
-        Catch
+        Catch ex As Exception
+            If chkShowReport.Checked = True Then Error_Report.WriteReport(ex.ToString)
         End Try
     End Sub
 

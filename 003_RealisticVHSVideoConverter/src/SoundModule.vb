@@ -57,7 +57,7 @@ Module SoundModule
         ArtifactPlayer.StartInfo.CreateNoWindow = True
         ArtifactPlayer.StartInfo.UseShellExecute = False
         ArtifactPlayer.StartInfo.FileName = Application.StartupPath & "\ffplay.exe"
-        ArtifactPlayer.StartInfo.Arguments = "-nodisp -loop 0 -loglevel quiet -af volume=" & Main.trkArtifactVolume.Value / 100 & " artifact.mp3"
+        ArtifactPlayer.StartInfo.Arguments = "-nodisp -loop 0 -loglevel quiet -af volume=" & (Main.trkArtifactVolume.Value / 100).ToString(Globalization.CultureInfo.InvariantCulture) & " artifact.mp3"
         ArtifactPlayer.Start()
     End Sub
 

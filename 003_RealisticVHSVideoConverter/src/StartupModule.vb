@@ -31,7 +31,9 @@ Module StartupModule
                 MsgBox("Could not execute the process due the required libraries assemblies are missing or corrupted. Please reinstall the utility within the assemblies and try again.", MsgBoxStyle.Critical, "Error")
                 End
             End If
-            Dim AssemblyFileReading As Object = New StreamReader(Assemblies(AssemblyFiles)).Read
+            Using AssemblyFile As New StreamReader(Assemblies(AssemblyFiles))
+                Dim AssemblyFileReading As Object = AssemblyFile.Read
+            End Using
         Next
     End Sub
 
@@ -51,6 +53,7 @@ Module StartupModule
 
                 If Not Process.GetProcessesByName("vhsconvert-update")(0).HasExited Then
                     Process.GetProcessesByName("vhsconvert-update")(0).Kill()
+                    Process.GetProcessesByName("vhsconvert-update")(0).WaitForExit()
                 End If
 
             Catch ex As Exception
@@ -115,7 +118,7 @@ Module StartupModule
                 Main.trkGlitchShiftIntensity.Enabled = False
                 Main.lblGlitchEffect.Enabled = False
                 Main.lblGlitchEffect.Text = Translations.Label_GlitchEffect & Translations.Label_UnsupportedWin10
-                If MsgBox(Translations.MSG_ImportantNotice, MsgBoxStyle.OkCancel + MsgBoxStyle.Question + MsgBoxStyle.Critical, Translations.MSGCpt_ImportantNotice) = MsgBoxResult.Cancel Then
+                If MsgBox(Translations.MSG_ImportantNotice, MsgBoxStyle.OkCancel + MsgBoxStyle.Critical, Translations.MSGCpt_ImportantNotice) = MsgBoxResult.Cancel Then
                     End
                 End If
             End If

@@ -13,7 +13,10 @@ Public Class UpdateChangelog
             rtfChangelog.Text = info.ReadToEnd()
             info.Close()
         Catch ex As Exception
-
+            rtfChangelog.Text = Realistic_VHS_Video_Converter_Languages_Libraries.Translations.Label_UpdateError
+            If Settings.chkShowReport.Checked Then
+                Error_Report.WriteReport(ex.ToString)
+            End If
         End Try
     End Sub
 

@@ -117,12 +117,16 @@ Module UpdateModule
             About.progressbarUpdate.Visible = False
             About.btnUpdate.Text = Translations.Button_Update
 
+            ' A file still held after 5 s stays, and the next start deletes it.
+            Dim Tries As Integer = 0
             Do
                 Try
                     My.Computer.FileSystem.DeleteFile(UpdateExeFile)
                 Catch
+                    Sleep(100)
+                    Tries += 1
                 End Try
-            Loop Until Not My.Computer.FileSystem.FileExists(UpdateExeFile)
+            Loop Until Not My.Computer.FileSystem.FileExists(UpdateExeFile) Or Tries = 50
 
             About.lblUpdateStatus.Text = Translations.Label_UpdateCanceled
             Exit Sub
@@ -136,16 +140,39 @@ Module UpdateModule
             About.progressbarUpdate.Value = e.ProgressPercentage
             SplashScreen.lblInit.Text = Translations.Label_DownloadUpdate & " ( " & e.ProgressPercentage & "% - " & Format_Size(e.BytesReceived) & "/" & Format_Size(e.TotalBytesToReceive) & " )"
             SplashScreen.prgInitial.Value = e.ProgressPercentage
-            If About.progressbarUpdate.Value = About.progressbarUpdate.Maximum Then
-                Dim proc As New Process
-                proc.StartInfo.FileName = UpdateExeFile
-                proc.StartInfo.Arguments = "/Update /D=" & Application.StartupPath
-                proc.StartInfo.Verb = "runas"
-                proc.Start()
-                End
-            End If
         Catch ex As Exception
             WC.CancelAsync()
+            About.lblUpdateStatus.Text = Translations.Label_UpdateError
+            About.btnCheckforUpdates.Enabled = True
+            About.btnChangelog.Enabled = True
+            About.progressbarUpdate.Value = 0
+            About.progressbarUpdate.Visible = False
+            SplashScreen.prgInitial.Value = 0
+            UpdateMode = False
+            AutoUpdateDownload = False
+            ' The download may still hold the file; then the next start deletes it.
+            Try
+                My.Computer.FileSystem.DeleteFile(UpdateExeFile)
+            Catch
+            End Try
+            If Settings.chkShowReport.Checked Then
+                Error_Report.WriteReport(ex.ToString)
+            End If
+            Exit Sub
+        End Try
+    End Sub
+
+    ' The installer is handed over once the download has ended and closed its file.
+    Private Sub WC_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles WC.DownloadFileCompleted
+        If e.Cancelled Or e.Error IsNot Nothing Then Exit Sub
+        Try
+            Dim proc As New Process
+            proc.StartInfo.FileName = UpdateExeFile
+            proc.StartInfo.Arguments = "/Update /D=" & Application.StartupPath
+            proc.StartInfo.Verb = "runas"
+            proc.Start()
+            End
+        Catch ex As Exception
             About.lblUpdateStatus.Text = Translations.Label_UpdateError
             About.btnCheckforUpdates.Enabled = True
             About.btnChangelog.Enabled = True
@@ -158,7 +185,6 @@ Module UpdateModule
             If Settings.chkShowReport.Checked Then
                 Error_Report.WriteReport(ex.ToString)
             End If
-            Exit Sub
         End Try
     End Sub
 
