@@ -141,24 +141,7 @@ Module UpdateModule
             SplashScreen.lblInit.Text = Translations.Label_DownloadUpdate & " ( " & e.ProgressPercentage & "% - " & Format_Size(e.BytesReceived) & "/" & Format_Size(e.TotalBytesToReceive) & " )"
             SplashScreen.prgInitial.Value = e.ProgressPercentage
         Catch ex As Exception
-            WC.CancelAsync()
-            About.lblUpdateStatus.Text = Translations.Label_UpdateError
-            About.btnCheckforUpdates.Enabled = True
-            About.btnChangelog.Enabled = True
-            About.progressbarUpdate.Value = 0
-            About.progressbarUpdate.Visible = False
-            SplashScreen.prgInitial.Value = 0
-            UpdateMode = False
-            AutoUpdateDownload = False
-            ' The download may still hold the file; then the next start deletes it.
-            Try
-                My.Computer.FileSystem.DeleteFile(UpdateExeFile)
-            Catch
-            End Try
-            If Settings.chkShowReport.Checked Then
-                Error_Report.WriteReport(ex.ToString)
-            End If
-            Exit Sub
+            UpdateFailed(ex)
         End Try
     End Sub
 
@@ -173,19 +156,29 @@ Module UpdateModule
             proc.Start()
             End
         Catch ex As Exception
-            About.lblUpdateStatus.Text = Translations.Label_UpdateError
-            About.btnCheckforUpdates.Enabled = True
-            About.btnChangelog.Enabled = True
-            About.progressbarUpdate.Value = 0
-            About.progressbarUpdate.Visible = False
-            SplashScreen.prgInitial.Value = 0
-            UpdateMode = False
-            AutoUpdateDownload = False
-            My.Computer.FileSystem.DeleteFile(UpdateExeFile)
-            If Settings.chkShowReport.Checked Then
-                Error_Report.WriteReport(ex.ToString)
-            End If
+            UpdateFailed(ex)
         End Try
+    End Sub
+
+    ' Ends a failed download or hand-over: About and the splash screen are reset and the file removed.
+    Private Sub UpdateFailed(ex As Exception)
+        WC.CancelAsync()
+        About.lblUpdateStatus.Text = Translations.Label_UpdateError
+        About.btnCheckforUpdates.Enabled = True
+        About.btnChangelog.Enabled = True
+        About.progressbarUpdate.Value = 0
+        About.progressbarUpdate.Visible = False
+        SplashScreen.prgInitial.Value = 0
+        UpdateMode = False
+        AutoUpdateDownload = False
+        ' The download may still hold the file; then the next start deletes it.
+        Try
+            My.Computer.FileSystem.DeleteFile(UpdateExeFile)
+        Catch
+        End Try
+        If Settings.chkShowReport.Checked Then
+            Error_Report.WriteReport(ex.ToString)
+        End If
     End Sub
 
     Public Function Format_Size(ByVal Output_Size As Double) As String
