@@ -81,22 +81,22 @@ Module AssembliesLoaderModule
             timerLoadAssembly.Stop()
 
             'Count of referenced assemblies
-            Dim t As Object = Reflection.Assembly.GetExecutingAssembly.GetReferencedAssemblies.Count
+            Dim AssemblyCount As Integer = Reflection.Assembly.GetExecutingAssembly.GetReferencedAssemblies.Count
 
             'Initialize the progress bar
             SplashScreen.prgInitial.Style = ProgressBarStyle.Blocks
-            SplashScreen.prgInitial.Maximum = t
+            SplashScreen.prgInitial.Maximum = AssemblyCount
 
-            ' Runs t+1 steps so the bar ends full, e.g. 5 referenced assemblies give values 0 to 5
-            ' with Maximum 5.
-            For n = 0 To t
+            ' Runs AssemblyCount+1 steps so the bar ends full, e.g. 5 referenced assemblies give
+            ' values 0 to 5 with Maximum 5.
+            For n = 0 To AssemblyCount
 
                 Try
 
                     ' Each step pauses Delay(0 to 6): Rnd with a positive argument gives a value
                     ' in [0,1), which is scaled by 6 and rounded.
                     SplashScreen.prgInitial.Value = n
-                    SplashScreen.lblInit.Text = Translations.Label_LoadAssembly & n & "/" & t
+                    SplashScreen.lblInit.Text = Translations.Label_LoadAssembly & n & "/" & AssemblyCount
 
 
                     'This delays the splash screen progress bar 
@@ -126,7 +126,7 @@ Module AssembliesLoaderModule
             'Count resources
             Dim rm As Resources.ResourceManager
             Dim rs As Resources.ResourceSet
-            Dim i As Integer
+            Dim ResourceCount As Integer
 
             rm = My.Resources.Resources.ResourceManager
             ' Only the invariant-culture resources are counted, with no fallback to parent
@@ -136,23 +136,23 @@ Module AssembliesLoaderModule
             ' The loop only counts entries, and DoEvents keeps the splash screen responsive
             ' meanwhile.
             For Each item As DictionaryEntry In rs
-                i += 1
+                ResourceCount += 1
                 Application.DoEvents()
             Next
 
 
             ' The bar restarts at 0 for the resource phase.
             SplashScreen.prgInitial.Value = 0
-            SplashScreen.prgInitial.Maximum = i
+            SplashScreen.prgInitial.Maximum = ResourceCount
 
 
             'Step the progress bar through the resources
-            For J = 0 To i
+            For J = 0 To ResourceCount
 
                 Try
 
                     SplashScreen.prgInitial.Value = J
-                    SplashScreen.lblInit.Text = Translations.Label_LoadResources & J & "/" & i
+                    SplashScreen.lblInit.Text = Translations.Label_LoadResources & J & "/" & ResourceCount
 
 
                     'This delays the splash screen progress bar 
@@ -247,9 +247,6 @@ Module AssembliesLoaderModule
             Thread.Sleep(1)
             Application.DoEvents()
         Next
-
-        'Reset this to zero 
-        interval = 0
 
     End Sub
 

@@ -3,7 +3,7 @@ Imports System.Runtime.InteropServices
 
 Module CustomFont
     Private _pfc As PrivateFontCollection = Nothing
-    Private FontName As Object
+    Private FontData As Object
     Private FontLength As Integer
     Private fontMemPointer As IntPtr
 
@@ -12,15 +12,15 @@ Module CustomFont
             ' Indexes 0 and 3 share the vcr font; any other index keeps whichever font data was
             ' set last.
             If Main.cmbFonts.SelectedIndex = 0 Or Main.cmbFonts.SelectedIndex = 3 Then
-                FontName = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.vcr
+                FontData = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.vcr
                 FontLength = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.vcr.Length
             End If
             If Main.cmbFonts.SelectedIndex = 1 Then
-                FontName = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.teletactile
+                FontData = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.teletactile
                 FontLength = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.teletactile.Length
             End If
             If Main.cmbFonts.SelectedIndex = 2 Then
-                FontName = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.kindlyrewind
+                FontData = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.kindlyrewind
                 FontLength = Global.Realistic_VHS_Video_Converter_Resources_Libraries.My.Resources.Resources.kindlyrewind.Length
             End If
             ' Every call builds a new collection from the selected font bytes.
@@ -42,9 +42,9 @@ Module CustomFont
             ResetFont()
             _pfc = New PrivateFontCollection
             fontMemPointer = Marshal.AllocCoTaskMem(FontLength)
-            ' FontLength is set together with FontName above, so the copy covers the whole
+            ' FontLength is set together with FontData above, so the copy covers the whole
             ' resource.
-            Marshal.Copy(FontName, 0, fontMemPointer, FontLength)
+            Marshal.Copy(FontData, 0, fontMemPointer, FontLength)
             _pfc.AddMemoryFont(fontMemPointer, FontLength)
         Catch ex As Exception
         End Try

@@ -341,12 +341,12 @@ Public Class Main
             MyProcess.FileName = Application.StartupPath + "\ffplay.exe"
             ' ffplay gets the bare name and inherits TempPath as its directory, as the other players do.
             ChDir(TempPath)
-            ' Convert.ToChar(34) is a double quote, so paths with spaces survive. The resolution
-            ' text "640x480" becomes "scale=640:480", and setdar=4/3 forces a 4:3 display whatever
-            ' the clip's own aspect. -autoexit closes the window when the clip ends.
-            MyProcess.Arguments = "-i " + CStr(Convert.ToChar(34)) + "overlay.mp4" + CStr(Convert.ToChar(34)) + _
-                "  " + "-vf " + CStr(Convert.ToChar(34)) + "scale=" + Me.cmbScrResolution.Text.Replace("x", ":") + _
-                ", setdar=4/3" + CStr(Convert.ToChar(34)) + " -autoexit -x 800 -y 600 -window_title " + """" + Realistic_VHS_Video_Converter_Languages_Libraries.Translations.FFplay_Caption_OverlayPreview + " - Realistic VHS Video Converter"""
+            ' The file name and the filter list are quoted, so paths with spaces survive. The
+            ' resolution text "640x480" becomes "scale=640:480", and setdar=4/3 forces a 4:3 display
+            ' whatever the clip's own aspect. -autoexit closes the window when the clip ends.
+            MyProcess.Arguments = "-i ""overlay.mp4""" + _
+                "  -vf ""scale=" + Me.cmbScrResolution.Text.Replace("x", ":") + _
+                ", setdar=4/3"" -autoexit -x 800 -y 600 -window_title """ + Realistic_VHS_Video_Converter_Languages_Libraries.Translations.FFplay_Caption_OverlayPreview + " - Realistic VHS Video Converter"""
             ' WaitForExit blocks the UI thread until the player window closes. The temp folder can
             ' only be deleted after that, because the player holds overlay.mp4 open until it
             ' exits.

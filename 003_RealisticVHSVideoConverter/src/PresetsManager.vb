@@ -29,7 +29,7 @@ Public Class PresetsManager
         End If
     End Sub
 
-    Private Sub btnSelectPreset_Click(sender As Object, e As EventArgs) Handles btnLoadPreset.Click
+    Private Sub btnLoadPreset_Click(sender As Object, e As EventArgs) Handles btnLoadPreset.Click
         If lstPresets.SelectedItems.Count > 0 Then
             ' LoadPreset sets the status label itself on success, so only the default branch sets
             ' it here.

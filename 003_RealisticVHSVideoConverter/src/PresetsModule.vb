@@ -12,8 +12,8 @@ Module PresetsModule
     ''' </summary>
     Public Sub RefreshPresets()
         ' Creating the folder first keeps GetFiles from throwing on a first run.
-        If Not My.Computer.FileSystem().DirectoryExists(PresetsPath) Then
-            My.Computer.FileSystem().CreateDirectory(PresetsPath)
+        If Not My.Computer.FileSystem.DirectoryExists(PresetsPath) Then
+            My.Computer.FileSystem.CreateDirectory(PresetsPath)
         End If
 
         PresetsManager.lstPresets.Items.Clear()
@@ -23,8 +23,8 @@ Module PresetsModule
             PresetsManager.lstPresets.Items.Add(Realistic_VHS_Video_Converter_Languages_Libraries.Translations.ListBoxItem_DefaultPreset)
 
             For i = 0 To Directory.GetFiles(PresetsPath, "*.ini*").Length - 1
-                Dim fleNames() As String = Directory.GetFiles(PresetsPath, "*.ini*")
-                PresetsManager.lstPresets.Items.Add(Path.GetFileNameWithoutExtension(fleNames(i)))
+                Dim PresetFiles() As String = Directory.GetFiles(PresetsPath, "*.ini*")
+                PresetsManager.lstPresets.Items.Add(Path.GetFileNameWithoutExtension(PresetFiles(i)))
             Next
 
         Catch ex As Exception

@@ -1,4 +1,3 @@
-Imports System.Drawing.Text
 Imports System.IO
 Imports Realistic_VHS_Video_Converter_Languages_Libraries
 

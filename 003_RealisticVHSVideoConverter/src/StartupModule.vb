@@ -26,13 +26,13 @@ Module StartupModule
     Private Glitch0rAssembly As StreamReader
 
     Public Sub LoadAssemblies()
-        For AssemblyFiles = 0 To Assemblies.Count - 1
-            If Not My.Computer.FileSystem.FileExists(Assemblies(AssemblyFiles)) Then
+        For AssemblyIndex = 0 To Assemblies.Count - 1
+            If Not My.Computer.FileSystem.FileExists(Assemblies(AssemblyIndex)) Then
                 MsgBox("Could not execute the process due the required libraries assemblies are missing or corrupted. Please reinstall the utility within the assemblies and try again.", MsgBoxStyle.Critical, "Error")
                 End
             End If
-            Using AssemblyFile As New StreamReader(Assemblies(AssemblyFiles))
-                Dim AssemblyFileReading As Object = AssemblyFile.Read
+            Using AssemblyFile As New StreamReader(Assemblies(AssemblyIndex))
+                AssemblyFile.Read()
             End Using
         Next
     End Sub
